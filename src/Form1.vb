@@ -47,9 +47,8 @@ Partial Public Class Form1
             TextBox10.Text = "Cannot Compute"
         End If
 
-        ' Both bounds are strict, so -1 and 1 themselves show "Cannot Compute". VB's And evaluates
-        ' both conversions.
-        If (Convert.ToDouble(TempDecimal) > -1) And (Convert.ToDouble(TempDecimal) < 1) Then
+        ' VB's And evaluates both conversions.
+        If (Convert.ToDouble(TempDecimal) >= -1) And (Convert.ToDouble(TempDecimal) <= 1) Then
             ResultDecimal = DecimalOps.Asin(TempDecimal)
             TextBox8.Text = ResultDecimal.ToString
         Else

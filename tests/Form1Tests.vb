@@ -6,15 +6,13 @@ Imports Xunit
 
 Public Class Form1Tests
 
-    ' Enters the value and clicks Compute! on a shown Form1; returns the form to read its boxes.
-    Private Shared Function Compute(ByVal Value As String) As Form1
+    ' Shows the form, enters the value and clicks Compute!.
+    Private Shared Sub Compute(ByVal Form As Form1, ByVal Value As String)
         Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
-        Dim Form As New Form1
         Form.Show()
         Form.Controls("DecimalValue").Text = Value
         CType(Form.Controls("ComputeBtn"), Button).PerformClick()
-        Return Form
-    End Function
+    End Sub
 
     Private Shared Function Box(ByVal Form As Form1, ByVal Number As Integer) As String
         Return Form.Controls("TextBox" & Number).Text
@@ -22,7 +20,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ComputeFillsAllTenBoxes()
-        Using Form As Form1 = Compute("0.5")
+        Using Form As New Form1
+            Compute(Form, "0.5")
             Dim Expected() As String = {"-0.693147180559945", "-0.301029995663981", "-1", "1.64872127070013", "0.54630248984379",
                                         "0.479425538604203", "0.877582561890373", "0.523598775598299", "0.463647609000806", "0.707106781186548"}
             For Number As Integer = 1 To 10
@@ -34,31 +33,27 @@ Public Class Form1Tests
     <Fact>
     Public Sub DomainGuardsShowCannotCompute()
         For Each Value As String In {"0", "-2"}
-            Using Form As Form1 = Compute(Value)
+            Using Form As New Form1
+                Compute(Form, Value)
                 For Number As Integer = 1 To 3
                     Assert.Equal("Cannot Compute", Box(Form, Number))
                 Next
                 Assert.Equal(If(Value = "0", "0", "Cannot Compute"), Box(Form, 10))
             End Using
         Next
-        Using Form As Form1 = Compute("1.5")
-            Assert.Equal("Cannot Compute", Box(Form, 8))
-        End Using
-        Using Form As Form1 = Compute("1")
-            Assert.Equal("1.5707963267949", Box(Form, 8))
-        End Using
-        Using Form As Form1 = Compute("-1")
-            Assert.Equal("-1.5707963267949", Box(Form, 8))
-        End Using
+        For Each InverseSine As String() In {({"1.5", "Cannot Compute"}), ({"1", "1.5707963267949"}), ({"-1", "-1.5707963267949"})}
+            Using Form As New Form1
+                Compute(Form, InverseSine(0))
+                Assert.Equal(InverseSine(1), Box(Form, 8))
+            End Using
+        Next
     End Sub
 
     <Fact>
     Public Sub BadInputThrowsAndChangesNoBox()
         For Each Value As String In {"", "abc"}
             Using Form As New Form1
-                Form.Show()
-                Form.Controls("DecimalValue").Text = Value
-                Assert.Throws(Of FormatException)(Sub() CType(Form.Controls("ComputeBtn"), Button).PerformClick())
+                Assert.Throws(Of FormatException)(Sub() Compute(Form, Value))
                 For Number As Integer = 1 To 10
                     Assert.Equal("TextBox" & Number, Box(Form, Number))
                 Next

@@ -55,8 +55,12 @@ Partial Public Class Form1
             TextBox8.Text = "Cannot Compute"
         End If
 
-        ResultDecimal = DecimalOps.Exp(TempDecimal)
-        TextBox4.Text = ResultDecimal.ToString
+        If TempDecimal < DecimalOps.Log(Decimal.MaxValue) Then
+            ResultDecimal = DecimalOps.Exp(TempDecimal)
+            TextBox4.Text = ResultDecimal.ToString
+        Else
+            TextBox4.Text = "Cannot Compute"
+        End If
 
         ResultDecimal = DecimalOps.Tan(TempDecimal)
         TextBox5.Text = ResultDecimal.ToString

@@ -47,6 +47,10 @@ Public Class Form1Tests
                 Assert.Equal(InverseSine(1), Box(Form, 8))
             End Using
         Next
+        Using Form As New Form1
+            Compute(Form, "100")
+            Assert.Equal("Cannot Compute", Box(Form, 4))
+        End Using
     End Sub
 
     <Fact>
